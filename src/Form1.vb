@@ -49,6 +49,34 @@ Public Class Form1
 
     End Sub
 
+    Private Sub mouse_down(sender As Object, e As MouseEventArgs)
+        mouse_sw = True
+        BackPos = e.Location
+        cleaner = RadioButton6.Checked
+    End Sub
+
+    Private Sub mouse_move(sender As Object, e As MouseEventArgs)
+        If mouse_sw = False Then Exit Sub
+        Dim pen_color As Color = My.Settings.Pen1
+        If cleaner = True Then
+            pen_color = My.Settings.BackColor
+        ElseIf RadioButton2.Checked Then
+            pen_color = My.Settings.Pen2
+        ElseIf RadioButton3.Checked Then
+            pen_color = My.Settings.Pen3
+        ElseIf RadioButton4.Checked Then
+            pen_color = My.Settings.Pen4
+        ElseIf RadioButton5.Checked Then
+            pen_color = My.Settings.Pen5
+        End If
+        Dim g As Graphics = drawzone.CreateGraphics()
+        Dim p As New Pen(pen_color, My.Settings.PenSize)
+        g.DrawLine(p, BackPos, e.Location)
+        p.Dispose()
+        g.Dispose()
+        BackPos = e.Location
+    End Sub
+
     Private Sub mouse_up(sender As Object, e As MouseEventArgs) Handles drawzone.MouseUp
         mouse_sw = False
         cleaner = False
