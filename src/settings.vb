@@ -67,6 +67,7 @@ Public Class settings
     ''' Cancel drops every swatch change, because only OK copies the buttons into My.Settings.
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Close()
         Dispose()
     End Sub
 
@@ -82,6 +83,7 @@ Public Class settings
         My.Settings.PenSize = MaskedTextBox1.Text
         Form1.paint_can = False
         Form1.BackColor = backb.BackColor
+        Close()
         Dispose()
     End Sub
 
