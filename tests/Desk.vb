@@ -8,6 +8,15 @@ Imports System.Reflection
 ''' </summary>
 Friend Module Desk
 
+    Sub New()
+        NewSettingsFolder()
+    End Sub
+
+    ''' <summary>Under Mono the settings live in $XDG_DATA_HOME: a new folder stands for a first start, away from the user's.</summary>
+    Sub NewSettingsFolder()
+        Environment.SetEnvironmentVariable("XDG_DATA_HOME", IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName)
+    End Sub
+
     Function Start() As Form1
         Dim app As New My.MyApplication()
         app.GetType().GetMethod("OnCreateMainForm", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(app, Nothing)

@@ -1,8 +1,7 @@
 Public Class KeepSettingsTests
 
-    ''' <summary>Under Mono the settings live in $XDG_DATA_HOME: a new folder stands for a first start.</summary>
     Public Sub New()
-        Environment.SetEnvironmentVariable("XDG_DATA_HOME", IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())).FullName)
+        Desk.NewSettingsFolder()
     End Sub
 
     <Fact>
@@ -28,7 +27,8 @@ Public Class KeepSettingsTests
         AddHandler board.Shown, Sub() board.BeginInvoke(New Action(AddressOf board.Button2.PerformClick))
         My.MyProject.Application.Run({})
         Assert.True(board.IsDisposed)
-        Assert.Equal(4, New My.MySettings().PenSize)
+        My.Settings.Reload()
+        Assert.Equal(4, My.Settings.PenSize)
     End Sub
 
 End Class
