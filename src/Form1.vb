@@ -20,7 +20,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub Form1_deshow(sender As Object, e As EventArgs) Handles MyBase.Paint
+    Private Sub Form1_Paint(sender As Object, e As EventArgs) Handles MyBase.Paint
 
         ' A False flag skips one image reassignment and is then reset, so it suppresses only the
         ' next repaint.
